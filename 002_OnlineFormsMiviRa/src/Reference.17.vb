@@ -1,0 +1,1398 @@
+Option Strict On
+Option Explicit On
+
+
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPhsEUdfTypeAttributes
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Holds the sort code, proposal, sixty custom values and edit stamp of one record, each as
+    ''' an AttributeType. The schema defines this type inline under its parent element, so it
+    ''' has no named type of its own. No property carries an element attribute, so each is
+    ''' written as a child element named exactly as the property. Renaming a property changes
+    ''' the element name. A property left Nothing is omitted from the XML.
+    ''' </summary>
+    Private sortCodeField As AttributeType
+    
+    ''' <summary>
+    ''' Without Order values, elements follow the order the serializer reflects the members in,
+    ''' which in practice is declaration order. sortCode comes before proposal here but after it
+    ''' in the offset and measure classes, so don't reorder one class to match another.
+    ''' </summary>
+    Private proposalField As AttributeType
+    
+    ''' <summary>
+    ''' custom001 to custom060 are sixty separate properties, not a collection. Code that walks
+    ''' them has to name each one or use reflection. The three-digit padding is part of each
+    ''' element name.
+    ''' </summary>
+    Private custom001Field As AttributeType
+    
+    Private custom002Field As AttributeType
+    
+    Private custom003Field As AttributeType
+    
+    Private custom004Field As AttributeType
+    
+    Private custom005Field As AttributeType
+    
+    Private custom006Field As AttributeType
+    
+    Private custom007Field As AttributeType
+    
+    Private custom008Field As AttributeType
+    
+    Private custom009Field As AttributeType
+    
+    Private custom010Field As AttributeType
+    
+    Private custom011Field As AttributeType
+    
+    Private custom012Field As AttributeType
+    
+    Private custom013Field As AttributeType
+    
+    Private custom014Field As AttributeType
+    
+    Private custom015Field As AttributeType
+    
+    Private custom016Field As AttributeType
+    
+    Private custom017Field As AttributeType
+    
+    Private custom018Field As AttributeType
+    
+    Private custom019Field As AttributeType
+    
+    Private custom020Field As AttributeType
+    
+    Private custom021Field As AttributeType
+    
+    Private custom022Field As AttributeType
+    
+    Private custom023Field As AttributeType
+    
+    Private custom024Field As AttributeType
+    
+    Private custom025Field As AttributeType
+    
+    Private custom026Field As AttributeType
+    
+    Private custom027Field As AttributeType
+    
+    Private custom028Field As AttributeType
+    
+    Private custom029Field As AttributeType
+    
+    Private custom030Field As AttributeType
+    
+    Private custom031Field As AttributeType
+    
+    Private custom032Field As AttributeType
+    
+    Private custom033Field As AttributeType
+    
+    Private custom034Field As AttributeType
+    
+    Private custom035Field As AttributeType
+    
+    Private custom036Field As AttributeType
+    
+    Private custom037Field As AttributeType
+    
+    Private custom038Field As AttributeType
+    
+    Private custom039Field As AttributeType
+    
+    Private custom040Field As AttributeType
+    
+    Private custom041Field As AttributeType
+    
+    Private custom042Field As AttributeType
+    
+    Private custom043Field As AttributeType
+    
+    Private custom044Field As AttributeType
+    
+    Private custom045Field As AttributeType
+    
+    Private custom046Field As AttributeType
+    
+    Private custom047Field As AttributeType
+    
+    Private custom048Field As AttributeType
+    
+    Private custom049Field As AttributeType
+    
+    Private custom050Field As AttributeType
+    
+    Private custom051Field As AttributeType
+    
+    Private custom052Field As AttributeType
+    
+    Private custom053Field As AttributeType
+    
+    Private custom054Field As AttributeType
+    
+    Private custom055Field As AttributeType
+    
+    Private custom056Field As AttributeType
+    
+    Private custom057Field As AttributeType
+    
+    Private custom058Field As AttributeType
+    
+    Private custom059Field As AttributeType
+    
+    Private custom060Field As AttributeType
+    
+    ''' <summary>
+    ''' editDate and editClerk are AttributeType like the rest, so no date parsing, formatting
+    ''' or clock reading happens in this class.
+    ''' </summary>
+    Private editDateField As AttributeType
+    
+    Private editClerkField As AttributeType
+    
+    '''<remarks/>
+    Public Property sortCode() As AttributeType
+        Get
+            Return Me.sortCodeField
+        End Get
+        Set
+            ' The field is assigned before the event is raised, so a handler that reads the
+            ' property back sees the new value.
+            Me.sortCodeField = value
+            Me.RaisePropertyChanged("sortCode")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property proposal() As AttributeType
+        Get
+            Return Me.proposalField
+        End Get
+        Set
+            Me.proposalField = value
+            Me.RaisePropertyChanged("proposal")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom001() As AttributeType
+        Get
+            Return Me.custom001Field
+        End Get
+        Set
+            Me.custom001Field = value
+            Me.RaisePropertyChanged("custom001")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom002() As AttributeType
+        Get
+            Return Me.custom002Field
+        End Get
+        Set
+            Me.custom002Field = value
+            Me.RaisePropertyChanged("custom002")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom003() As AttributeType
+        Get
+            Return Me.custom003Field
+        End Get
+        Set
+            Me.custom003Field = value
+            Me.RaisePropertyChanged("custom003")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom004() As AttributeType
+        Get
+            Return Me.custom004Field
+        End Get
+        Set
+            Me.custom004Field = value
+            Me.RaisePropertyChanged("custom004")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom005() As AttributeType
+        Get
+            Return Me.custom005Field
+        End Get
+        Set
+            Me.custom005Field = value
+            Me.RaisePropertyChanged("custom005")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom006() As AttributeType
+        Get
+            Return Me.custom006Field
+        End Get
+        Set
+            Me.custom006Field = value
+            Me.RaisePropertyChanged("custom006")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom007() As AttributeType
+        Get
+            Return Me.custom007Field
+        End Get
+        Set
+            Me.custom007Field = value
+            Me.RaisePropertyChanged("custom007")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom008() As AttributeType
+        Get
+            Return Me.custom008Field
+        End Get
+        Set
+            Me.custom008Field = value
+            Me.RaisePropertyChanged("custom008")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom009() As AttributeType
+        Get
+            Return Me.custom009Field
+        End Get
+        Set
+            Me.custom009Field = value
+            Me.RaisePropertyChanged("custom009")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom010() As AttributeType
+        Get
+            Return Me.custom010Field
+        End Get
+        Set
+            Me.custom010Field = value
+            Me.RaisePropertyChanged("custom010")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom011() As AttributeType
+        Get
+            Return Me.custom011Field
+        End Get
+        Set
+            Me.custom011Field = value
+            Me.RaisePropertyChanged("custom011")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom012() As AttributeType
+        Get
+            Return Me.custom012Field
+        End Get
+        Set
+            Me.custom012Field = value
+            Me.RaisePropertyChanged("custom012")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom013() As AttributeType
+        Get
+            Return Me.custom013Field
+        End Get
+        Set
+            Me.custom013Field = value
+            Me.RaisePropertyChanged("custom013")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom014() As AttributeType
+        Get
+            Return Me.custom014Field
+        End Get
+        Set
+            Me.custom014Field = value
+            Me.RaisePropertyChanged("custom014")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom015() As AttributeType
+        Get
+            Return Me.custom015Field
+        End Get
+        Set
+            Me.custom015Field = value
+            Me.RaisePropertyChanged("custom015")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom016() As AttributeType
+        Get
+            Return Me.custom016Field
+        End Get
+        Set
+            Me.custom016Field = value
+            Me.RaisePropertyChanged("custom016")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom017() As AttributeType
+        Get
+            Return Me.custom017Field
+        End Get
+        Set
+            Me.custom017Field = value
+            Me.RaisePropertyChanged("custom017")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom018() As AttributeType
+        Get
+            Return Me.custom018Field
+        End Get
+        Set
+            Me.custom018Field = value
+            Me.RaisePropertyChanged("custom018")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom019() As AttributeType
+        Get
+            Return Me.custom019Field
+        End Get
+        Set
+            Me.custom019Field = value
+            Me.RaisePropertyChanged("custom019")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom020() As AttributeType
+        Get
+            Return Me.custom020Field
+        End Get
+        Set
+            Me.custom020Field = value
+            Me.RaisePropertyChanged("custom020")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom021() As AttributeType
+        Get
+            Return Me.custom021Field
+        End Get
+        Set
+            Me.custom021Field = value
+            Me.RaisePropertyChanged("custom021")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom022() As AttributeType
+        Get
+            Return Me.custom022Field
+        End Get
+        Set
+            Me.custom022Field = value
+            Me.RaisePropertyChanged("custom022")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom023() As AttributeType
+        Get
+            Return Me.custom023Field
+        End Get
+        Set
+            Me.custom023Field = value
+            Me.RaisePropertyChanged("custom023")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom024() As AttributeType
+        Get
+            Return Me.custom024Field
+        End Get
+        Set
+            Me.custom024Field = value
+            Me.RaisePropertyChanged("custom024")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom025() As AttributeType
+        Get
+            Return Me.custom025Field
+        End Get
+        Set
+            Me.custom025Field = value
+            Me.RaisePropertyChanged("custom025")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom026() As AttributeType
+        Get
+            Return Me.custom026Field
+        End Get
+        Set
+            Me.custom026Field = value
+            Me.RaisePropertyChanged("custom026")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom027() As AttributeType
+        Get
+            Return Me.custom027Field
+        End Get
+        Set
+            Me.custom027Field = value
+            Me.RaisePropertyChanged("custom027")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom028() As AttributeType
+        Get
+            Return Me.custom028Field
+        End Get
+        Set
+            Me.custom028Field = value
+            Me.RaisePropertyChanged("custom028")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom029() As AttributeType
+        Get
+            Return Me.custom029Field
+        End Get
+        Set
+            Me.custom029Field = value
+            Me.RaisePropertyChanged("custom029")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom030() As AttributeType
+        Get
+            Return Me.custom030Field
+        End Get
+        Set
+            Me.custom030Field = value
+            Me.RaisePropertyChanged("custom030")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom031() As AttributeType
+        Get
+            Return Me.custom031Field
+        End Get
+        Set
+            Me.custom031Field = value
+            Me.RaisePropertyChanged("custom031")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom032() As AttributeType
+        Get
+            Return Me.custom032Field
+        End Get
+        Set
+            Me.custom032Field = value
+            Me.RaisePropertyChanged("custom032")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom033() As AttributeType
+        Get
+            Return Me.custom033Field
+        End Get
+        Set
+            Me.custom033Field = value
+            Me.RaisePropertyChanged("custom033")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom034() As AttributeType
+        Get
+            Return Me.custom034Field
+        End Get
+        Set
+            Me.custom034Field = value
+            Me.RaisePropertyChanged("custom034")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom035() As AttributeType
+        Get
+            Return Me.custom035Field
+        End Get
+        Set
+            Me.custom035Field = value
+            Me.RaisePropertyChanged("custom035")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom036() As AttributeType
+        Get
+            Return Me.custom036Field
+        End Get
+        Set
+            Me.custom036Field = value
+            Me.RaisePropertyChanged("custom036")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom037() As AttributeType
+        Get
+            Return Me.custom037Field
+        End Get
+        Set
+            Me.custom037Field = value
+            Me.RaisePropertyChanged("custom037")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom038() As AttributeType
+        Get
+            Return Me.custom038Field
+        End Get
+        Set
+            Me.custom038Field = value
+            Me.RaisePropertyChanged("custom038")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom039() As AttributeType
+        Get
+            Return Me.custom039Field
+        End Get
+        Set
+            Me.custom039Field = value
+            Me.RaisePropertyChanged("custom039")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom040() As AttributeType
+        Get
+            Return Me.custom040Field
+        End Get
+        Set
+            Me.custom040Field = value
+            Me.RaisePropertyChanged("custom040")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom041() As AttributeType
+        Get
+            Return Me.custom041Field
+        End Get
+        Set
+            Me.custom041Field = value
+            Me.RaisePropertyChanged("custom041")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom042() As AttributeType
+        Get
+            Return Me.custom042Field
+        End Get
+        Set
+            Me.custom042Field = value
+            Me.RaisePropertyChanged("custom042")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom043() As AttributeType
+        Get
+            Return Me.custom043Field
+        End Get
+        Set
+            Me.custom043Field = value
+            Me.RaisePropertyChanged("custom043")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom044() As AttributeType
+        Get
+            Return Me.custom044Field
+        End Get
+        Set
+            Me.custom044Field = value
+            Me.RaisePropertyChanged("custom044")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom045() As AttributeType
+        Get
+            Return Me.custom045Field
+        End Get
+        Set
+            Me.custom045Field = value
+            Me.RaisePropertyChanged("custom045")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom046() As AttributeType
+        Get
+            Return Me.custom046Field
+        End Get
+        Set
+            Me.custom046Field = value
+            Me.RaisePropertyChanged("custom046")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom047() As AttributeType
+        Get
+            Return Me.custom047Field
+        End Get
+        Set
+            Me.custom047Field = value
+            Me.RaisePropertyChanged("custom047")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom048() As AttributeType
+        Get
+            Return Me.custom048Field
+        End Get
+        Set
+            Me.custom048Field = value
+            Me.RaisePropertyChanged("custom048")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom049() As AttributeType
+        Get
+            Return Me.custom049Field
+        End Get
+        Set
+            Me.custom049Field = value
+            Me.RaisePropertyChanged("custom049")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom050() As AttributeType
+        Get
+            Return Me.custom050Field
+        End Get
+        Set
+            Me.custom050Field = value
+            Me.RaisePropertyChanged("custom050")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom051() As AttributeType
+        Get
+            Return Me.custom051Field
+        End Get
+        Set
+            Me.custom051Field = value
+            Me.RaisePropertyChanged("custom051")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom052() As AttributeType
+        Get
+            Return Me.custom052Field
+        End Get
+        Set
+            Me.custom052Field = value
+            Me.RaisePropertyChanged("custom052")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom053() As AttributeType
+        Get
+            Return Me.custom053Field
+        End Get
+        Set
+            Me.custom053Field = value
+            Me.RaisePropertyChanged("custom053")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom054() As AttributeType
+        Get
+            Return Me.custom054Field
+        End Get
+        Set
+            Me.custom054Field = value
+            Me.RaisePropertyChanged("custom054")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom055() As AttributeType
+        Get
+            Return Me.custom055Field
+        End Get
+        Set
+            Me.custom055Field = value
+            Me.RaisePropertyChanged("custom055")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom056() As AttributeType
+        Get
+            Return Me.custom056Field
+        End Get
+        Set
+            Me.custom056Field = value
+            Me.RaisePropertyChanged("custom056")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom057() As AttributeType
+        Get
+            Return Me.custom057Field
+        End Get
+        Set
+            Me.custom057Field = value
+            Me.RaisePropertyChanged("custom057")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom058() As AttributeType
+        Get
+            Return Me.custom058Field
+        End Get
+        Set
+            Me.custom058Field = value
+            Me.RaisePropertyChanged("custom058")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom059() As AttributeType
+        Get
+            Return Me.custom059Field
+        End Get
+        Set
+            Me.custom059Field = value
+            Me.RaisePropertyChanged("custom059")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property custom060() As AttributeType
+        Get
+            Return Me.custom060Field
+        End Get
+        Set
+            Me.custom060Field = value
+            Me.RaisePropertyChanged("custom060")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editDate() As AttributeType
+        Get
+            Return Me.editDateField
+        End Get
+        Set
+            Me.editDateField = value
+            Me.RaisePropertyChanged("editDate")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editClerk() As AttributeType
+        Get
+            Return Me.editClerkField
+        End Get
+        Set
+            Me.editClerkField = value
+            Me.RaisePropertyChanged("editClerk")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Raised after every assignment through a setter, including one that stores the same value
+    ''' or Nothing, since no setter compares old and new. Because the class is marked
+    ''' Serializable, binary serialization also walks this event's backing delegate. Every
+    ''' subscriber must then be serializable, or be detached first.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    ''' <summary>
+    ''' Raises PropertyChanged so bound controls reread the named property. The name travels as
+    ''' a plain string, so it must be spelt exactly as the property. A misspelt name still
+    ''' compiles, and the control simply never refreshes. It is Protected so a derived class can
+    ''' raise notices for members it adds.
+    ''' </summary>
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The event's backing delegate is copied to a local before the test. If the last
+        ' handler detaches on another thread between the test and the call, the local still
+        ' holds the old list, so the call cannot land on Nothing.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        ' With no subscribers the delegate is Nothing and the notice is dropped; the setter
+        ' has still stored its value.
+        If (Not (propertyChanged) Is Nothing) Then
+            ' Handlers run synchronously on the setter's thread, in subscription order. An
+            ' exception from one propagates out of the property setter and skips the later
+            ' handlers. The new value has already been stored by then.
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPhsEUdfTypeDetails
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Declares no data members, so it serializes as an empty element. Any child content the
+    ''' service sends inside it is skipped on deserialization rather than kept.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' Same local copy of the delegate as in the other classes, so a handler detaching
+        ' mid-call cannot cause a null call.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPhsOffsetType
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Pairs an attributes block with a details block for one offset. Order 0 and 1 fix
+    ''' attributes before details in the XML, whatever the declaration order. Once one
+    ''' serialized member of a class has an Order, every one must have it, or the serializer
+    ''' throws InvalidOperationException when it is built. A member added here therefore needs
+    ''' its own distinct Order of 2 or higher.
+    ''' </summary>
+    Private attributesField As AePPhsOffsetTypeAttributes
+    
+    Private detailsField As AePPhsOffsetTypeDetails
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property attributes() As AePPhsOffsetTypeAttributes
+        Get
+            ' Returns Nothing until set or filled by deserialization; nothing is created on
+            ' read, so check before reaching into it.
+            Return Me.attributesField
+        End Get
+        Set
+            ' Replacing the whole attributes object raises "attributes" only. Handlers
+            ' attached to the old object's own PropertyChanged stay on that object and hear
+            ' nothing from the new one.
+            Me.attributesField = value
+            Me.RaisePropertyChanged("attributes")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property details() As AePPhsOffsetTypeDetails
+        Get
+            Return Me.detailsField
+        End Get
+        Set
+            ' A details value of Nothing is left out of the XML entirely rather than written
+            ' as an empty element.
+            Me.detailsField = value
+            Me.RaisePropertyChanged("details")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Raised on every setter call, whether or not the value changed. It fires for a replaced
+    ''' attributes or details object, not for changes inside them.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The local copy keeps the test and the call on the same delegate list.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPhsOffsetTypeAttributes
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' The keys, sequence and dates of one offset line, each an AttributeType. No date
+    ''' comparison or range check happens here, so an end date before the start date is stored
+    ''' as given.
+    ''' </summary>
+    Private proposalField As AttributeType
+    
+    Private sortCodeField As AttributeType
+    
+    ''' <summary>
+    ''' The lower-case f and s in offsetfundingCode and offsetsubCode are part of the element
+    ''' names. Changing the casing would change the XML the service receives.
+    ''' </summary>
+    Private offsetfundingCodeField As AttributeType
+    
+    Private offsetsubCodeField As AttributeType
+    
+    ''' <summary>
+    ''' seq is stored with no check for duplicates. Nothing in this class ties it to other
+    ''' offset lines of the same proposal.
+    ''' </summary>
+    Private seqField As AttributeType
+    
+    Private subLedgerField As AttributeType
+    
+    Private startDateField As AttributeType
+    
+    Private endDateField As AttributeType
+    
+    ''' <summary>
+    ''' lockedDist is held like every other value; this class does not stop other properties
+    ''' from changing while it is set.
+    ''' </summary>
+    Private lockedDistField As AttributeType
+    
+    Private editDateField As AttributeType
+    
+    Private editClerkField As AttributeType
+    
+    '''<remarks/>
+    Public Property proposal() As AttributeType
+        Get
+            Return Me.proposalField
+        End Get
+        Set
+            Me.proposalField = value
+            Me.RaisePropertyChanged("proposal")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property sortCode() As AttributeType
+        Get
+            Return Me.sortCodeField
+        End Get
+        Set
+            Me.sortCodeField = value
+            Me.RaisePropertyChanged("sortCode")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property offsetfundingCode() As AttributeType
+        Get
+            Return Me.offsetfundingCodeField
+        End Get
+        Set
+            Me.offsetfundingCodeField = value
+            Me.RaisePropertyChanged("offsetfundingCode")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property offsetsubCode() As AttributeType
+        Get
+            Return Me.offsetsubCodeField
+        End Get
+        Set
+            Me.offsetsubCodeField = value
+            Me.RaisePropertyChanged("offsetsubCode")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property seq() As AttributeType
+        Get
+            Return Me.seqField
+        End Get
+        Set
+            Me.seqField = value
+            Me.RaisePropertyChanged("seq")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property subLedger() As AttributeType
+        Get
+            Return Me.subLedgerField
+        End Get
+        Set
+            Me.subLedgerField = value
+            Me.RaisePropertyChanged("subLedger")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property startDate() As AttributeType
+        Get
+            Return Me.startDateField
+        End Get
+        Set
+            Me.startDateField = value
+            Me.RaisePropertyChanged("startDate")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property endDate() As AttributeType
+        Get
+            Return Me.endDateField
+        End Get
+        Set
+            Me.endDateField = value
+            Me.RaisePropertyChanged("endDate")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property lockedDist() As AttributeType
+        Get
+            Return Me.lockedDistField
+        End Get
+        Set
+            Me.lockedDistField = value
+            Me.RaisePropertyChanged("lockedDist")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editDate() As AttributeType
+        Get
+            Return Me.editDateField
+        End Get
+        Set
+            Me.editDateField = value
+            Me.RaisePropertyChanged("editDate")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editClerk() As AttributeType
+        Get
+            Return Me.editClerkField
+        End Get
+        Set
+            Me.editClerkField = value
+            Me.RaisePropertyChanged("editClerk")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Raised on every setter call, whether or not the value changed.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The local copy keeps the test and the call on the same delegate list.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPhsOffsetTypeDetails
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Carries no data. It serializes as an empty element, and content the service puts inside
+    ''' it is dropped on deserialization.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The local copy keeps the test and the call on the same delegate list.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPmsMeasureType
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Same two-part shape as AePPhsOffsetType, under the same ordering rule. Attributes at
+    ''' Order 0 are written before details at Order 1. Any member added must carry its own
+    ''' distinct Order.
+    ''' </summary>
+    Private attributesField As AePPmsMeasureTypeAttributes
+    
+    Private detailsField As AePPmsMeasureTypeDetails
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property attributes() As AePPmsMeasureTypeAttributes
+        Get
+            ' Returns Nothing until set or deserialized; callers reading pmMeasure or longDesc
+            ' must check this first.
+            Return Me.attributesField
+        End Get
+        Set
+            ' Swapping the attributes object raises "attributes" only. Bindings to the old
+            ' object's properties do not follow to the new one.
+            Me.attributesField = value
+            Me.RaisePropertyChanged("attributes")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property details() As AePPmsMeasureTypeDetails
+        Get
+            Return Me.detailsField
+        End Get
+        Set
+            ' A details value of Nothing is omitted from the XML rather than written empty.
+            Me.detailsField = value
+            Me.RaisePropertyChanged("details")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Raised on every setter call, whether or not the value changed. It fires for a replaced
+    ''' attributes or details object, not for changes inside them.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The local copy keeps the test and the call on the same delegate list.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Partial Public Class AePPmsMeasureTypeAttributes
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' One performance measure of a proposal. longDesc is an AttributeType like the rest, so
+    ''' any length limit on the text is not enforced here.
+    ''' </summary>
+    Private proposalField As AttributeType
+    
+    Private sortCodeField As AttributeType
+    
+    Private pmiBasicField As AttributeType
+    
+    Private checkPointField As AttributeType
+    
+    Private pmMeasureField As AttributeType
+    
+    Private longDescField As AttributeType
+    
+    Private editDateField As AttributeType
+    
+    Private editClerkField As AttributeType
+    
+    '''<remarks/>
+    Public Property proposal() As AttributeType
+        Get
+            Return Me.proposalField
+        End Get
+        Set
+            Me.proposalField = value
+            Me.RaisePropertyChanged("proposal")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property sortCode() As AttributeType
+        Get
+            Return Me.sortCodeField
+        End Get
+        Set
+            Me.sortCodeField = value
+            Me.RaisePropertyChanged("sortCode")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property pmiBasic() As AttributeType
+        Get
+            Return Me.pmiBasicField
+        End Get
+        Set
+            Me.pmiBasicField = value
+            Me.RaisePropertyChanged("pmiBasic")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property checkPoint() As AttributeType
+        Get
+            Return Me.checkPointField
+        End Get
+        Set
+            ' The setter stores the value before raising the event, so handlers reading
+            ' checkPoint see the new value.
+            Me.checkPointField = value
+            Me.RaisePropertyChanged("checkPoint")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property pmMeasure() As AttributeType
+        Get
+            Return Me.pmMeasureField
+        End Get
+        Set
+            Me.pmMeasureField = value
+            Me.RaisePropertyChanged("pmMeasure")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property longDesc() As AttributeType
+        Get
+            Return Me.longDescField
+        End Get
+        Set
+            Me.longDescField = value
+            Me.RaisePropertyChanged("longDesc")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editDate() As AttributeType
+        Get
+            Return Me.editDateField
+        End Get
+        Set
+            Me.editDateField = value
+            Me.RaisePropertyChanged("editDate")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property editClerk() As AttributeType
+        Get
+            Return Me.editClerkField
+        End Get
+        Set
+            Me.editClerkField = value
+            Me.RaisePropertyChanged("editClerk")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Raised on every setter call, whether or not the value changed.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' The local copy keeps the test and the call on the same delegate list.
+        Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (propertyChanged) Is Nothing) Then
+            propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class

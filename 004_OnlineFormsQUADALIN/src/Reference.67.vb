@@ -1,0 +1,1083 @@
+Option Strict On
+Option Explicit On
+
+
+
+''' <summary>
+''' Serializable covers runtime serialization only. The SOAP body is produced by XmlSerializer
+''' from the Xml attributes and the namespace URI, which must match the service schema.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbEType
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private attributesField As AeIDisbETypeAttributes
+    
+    Private detailsField As AeIDisbETypeDetails
+    
+    ''' <summary>
+    ''' Order puts attributes before details in the element sequence. Once one member of a class
+    ''' carries Order, XmlSerializer requires it on every serialized member, so any element
+    ''' added here needs an Order too. Renumbering changes the sequence the service receives.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property attributes() As AeIDisbETypeAttributes
+        Get
+            Return Me.attributesField
+        End Get
+        Set
+            Me.attributesField = value
+            Me.RaisePropertyChanged("attributes")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property details() As AeIDisbETypeDetails
+        Get
+            Return Me.detailsField
+        End Get
+        Set
+            Me.detailsField = value
+            Me.RaisePropertyChanged("details")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' The event's hidden backing delegate is an ordinary field of this Serializable class.
+    ''' Binary serialization of an instance therefore also tries to serialize whatever handlers
+    ''' are subscribed.
+    ''' </summary>
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    ''' <summary>
+    ''' Fires on every set, even when the new value equals the old one. It fires after the field
+    ''' is assigned, so handlers read the new value. It runs synchronously on the setter's
+    ''' thread, and it does nothing when nobody is subscribed.
+    ''' </summary>
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' AnonymousType means this class maps to an unnamed type nested inside its parent element. The
+''' class name never appears on the wire, only the property names do.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbETypeAttributes
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private docNoField As AttributeType
+    
+    Private createdByField As AttributeType
+    
+    Private dateCreatedField As AttributeType
+    
+    Private descriptionField As AttributeType
+    
+    Private editDateField As AttributeType
+    
+    Private editClerkField As AttributeType
+    
+    Private longDescField As AttributeType
+    
+    Private linkTranxNumField As AttributeType
+    
+    ''' <summary>
+    ''' Each property is written as an element of the same name in the service namespace, so
+    ''' renaming a property changes what is sent. A property left Nothing is omitted from the
+    ''' message. None of these carry Order, so reordering the declarations can change the
+    ''' element sequence.
+    ''' </summary>
+    Public Property docNo() As AttributeType
+        Get
+            Return Me.docNoField
+        End Get
+        Set
+            Me.docNoField = value
+            Me.RaisePropertyChanged("docNo")
+        End Set
+    End Property
+    
+    Public Property createdBy() As AttributeType
+        Get
+            Return Me.createdByField
+        End Get
+        Set
+            Me.createdByField = value
+            Me.RaisePropertyChanged("createdBy")
+        End Set
+    End Property
+    
+    Public Property dateCreated() As AttributeType
+        Get
+            Return Me.dateCreatedField
+        End Get
+        Set
+            Me.dateCreatedField = value
+            Me.RaisePropertyChanged("dateCreated")
+        End Set
+    End Property
+    
+    Public Property description() As AttributeType
+        Get
+            Return Me.descriptionField
+        End Get
+        Set
+            Me.descriptionField = value
+            Me.RaisePropertyChanged("description")
+        End Set
+    End Property
+    
+    Public Property editDate() As AttributeType
+        Get
+            Return Me.editDateField
+        End Get
+        Set
+            Me.editDateField = value
+            Me.RaisePropertyChanged("editDate")
+        End Set
+    End Property
+    
+    Public Property editClerk() As AttributeType
+        Get
+            Return Me.editClerkField
+        End Get
+        Set
+            Me.editClerkField = value
+            Me.RaisePropertyChanged("editClerk")
+        End Set
+    End Property
+    
+    Public Property longDesc() As AttributeType
+        Get
+            Return Me.longDescField
+        End Get
+        Set
+            Me.longDescField = value
+            Me.RaisePropertyChanged("longDesc")
+        End Set
+    End Property
+    
+    Public Property linkTranxNum() As AttributeType
+        Get
+            Return Me.linkTranxNumField
+        End Get
+        Set
+            Me.linkTranxNumField = value
+            Me.RaisePropertyChanged("linkTranxNum")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' Anonymous type nested in the header's details element. Only the property and item names
+''' reach the wire.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbETypeDetails
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private aeIDisbDListField() As AeIDisbDType
+    
+    ''' <summary>
+    ''' Each array entry is written as an aeIDisbD element inside an aeIDisbDList wrapper. With
+    ''' IsNullable False, entries that are Nothing are skipped rather than written as nil
+    ''' elements, so fewer line elements can be sent than the array length. A Nothing array
+    ''' omits the wrapper, and an empty array writes an empty wrapper.
+    ''' </summary>
+    <System.Xml.Serialization.XmlArrayItemAttribute("aeIDisbD", IsNullable:=false)>  _
+    Public Property aeIDisbDList() As AeIDisbDType()
+        Get
+            Return Me.aeIDisbDListField
+        End Get
+        Set
+            Me.aeIDisbDListField = value
+            Me.RaisePropertyChanged("aeIDisbDList")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbDType
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private attributesField As AeIDisbDTypeAttributes
+    
+    Private detailsField As AeIDisbDTypeDetails
+    
+    ''' <summary>
+    ''' Same sequence rule as the header type: attributes at 0 before details at 1. Any new
+    ''' serialized member must also carry an Order.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property attributes() As AeIDisbDTypeAttributes
+        Get
+            Return Me.attributesField
+        End Get
+        Set
+            Me.attributesField = value
+            Me.RaisePropertyChanged("attributes")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property details() As AeIDisbDTypeDetails
+        Get
+            Return Me.detailsField
+        End Get
+        Set
+            Me.detailsField = value
+            Me.RaisePropertyChanged("details")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' Anonymous type nested in a line's attributes element, so renaming the class has no effect on
+''' the message.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbDTypeAttributes
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private docNoField As AttributeType
+    
+    Private itemNoField As AttributeType
+    
+    Private reversedQtyField As AttributeType
+    
+    Private revItemNoField As AttributeType
+    
+    Private proposalField As AttributeType
+    
+    Private sortCodeField As AttributeType
+    
+    Private warehouseField As AttributeType
+    
+    Private binLocationField As AttributeType
+    
+    Private sourceDocTypeField As AttributeType
+    
+    Private sourceDocNumField As AttributeType
+    
+    Private sourceDocItemField As AttributeType
+    
+    Private sourceDocSubSeqField As AttributeType
+    
+    Private vendPartField As AttributeType
+    
+    Private vendQtyField As AttributeType
+    
+    Private unitCostField As AttributeType
+    
+    Private poCodeField As AttributeType
+    
+    Private poItemField As AttributeType
+    
+    Private poSubDetailLineField As AttributeType
+    
+    Private partField As AttributeType
+    
+    Private editDateField As AttributeType
+    
+    Private editClerkField As AttributeType
+    
+    Private longDescField As AttributeType
+    
+    Private extRefcodeField As AttributeType
+    
+    Private adjTranxNoField As AttributeType
+    
+    Private currCodeField As AttributeType
+    
+    Private descriptionField As AttributeType
+    
+    Private tax1AmtField As AttributeType
+    
+    Private tax2AmtField As AttributeType
+    
+    Private tax1RebateAmtField As AttributeType
+    
+    Private shipAmtField As AttributeType
+    
+    Private markupAmtField As AttributeType
+    
+    Private discountAmtField As AttributeType
+    
+    Private invoiceQtyField As AttributeType
+    
+    Private invoiceTranxNoField As AttributeType
+    
+    Private invoiceLineSeqField As AttributeType
+    
+    Private invoiceSeqField As AttributeType
+    
+    Private invoiceUnitCostField As AttributeType
+    
+    Private capitalProjectField As AttributeType
+    
+    Private componentIdField As AttributeType
+    
+    Private componentField As AttributeType
+    
+    Private entryDateField As AttributeType
+    
+    ''' <summary>
+    ''' Line items follow the same rules as the header: element names are the property names,
+    ''' properties left Nothing are not sent, and no Order is given. The line's docNo, editDate,
+    ''' editClerk, longDesc and description are separate from the header fields of the same
+    ''' names.
+    ''' </summary>
+    Public Property docNo() As AttributeType
+        Get
+            Return Me.docNoField
+        End Get
+        Set
+            Me.docNoField = value
+            Me.RaisePropertyChanged("docNo")
+        End Set
+    End Property
+    
+    Public Property itemNo() As AttributeType
+        Get
+            Return Me.itemNoField
+        End Get
+        Set
+            Me.itemNoField = value
+            Me.RaisePropertyChanged("itemNo")
+        End Set
+    End Property
+    
+    Public Property reversedQty() As AttributeType
+        Get
+            Return Me.reversedQtyField
+        End Get
+        Set
+            Me.reversedQtyField = value
+            Me.RaisePropertyChanged("reversedQty")
+        End Set
+    End Property
+    
+    Public Property revItemNo() As AttributeType
+        Get
+            Return Me.revItemNoField
+        End Get
+        Set
+            Me.revItemNoField = value
+            Me.RaisePropertyChanged("revItemNo")
+        End Set
+    End Property
+    
+    Public Property proposal() As AttributeType
+        Get
+            Return Me.proposalField
+        End Get
+        Set
+            Me.proposalField = value
+            Me.RaisePropertyChanged("proposal")
+        End Set
+    End Property
+    
+    Public Property sortCode() As AttributeType
+        Get
+            Return Me.sortCodeField
+        End Get
+        Set
+            Me.sortCodeField = value
+            Me.RaisePropertyChanged("sortCode")
+        End Set
+    End Property
+    
+    Public Property warehouse() As AttributeType
+        Get
+            Return Me.warehouseField
+        End Get
+        Set
+            Me.warehouseField = value
+            Me.RaisePropertyChanged("warehouse")
+        End Set
+    End Property
+    
+    Public Property binLocation() As AttributeType
+        Get
+            Return Me.binLocationField
+        End Get
+        Set
+            Me.binLocationField = value
+            Me.RaisePropertyChanged("binLocation")
+        End Set
+    End Property
+    
+    Public Property sourceDocType() As AttributeType
+        Get
+            Return Me.sourceDocTypeField
+        End Get
+        Set
+            Me.sourceDocTypeField = value
+            Me.RaisePropertyChanged("sourceDocType")
+        End Set
+    End Property
+    
+    Public Property sourceDocNum() As AttributeType
+        Get
+            Return Me.sourceDocNumField
+        End Get
+        Set
+            Me.sourceDocNumField = value
+            Me.RaisePropertyChanged("sourceDocNum")
+        End Set
+    End Property
+    
+    Public Property sourceDocItem() As AttributeType
+        Get
+            Return Me.sourceDocItemField
+        End Get
+        Set
+            Me.sourceDocItemField = value
+            Me.RaisePropertyChanged("sourceDocItem")
+        End Set
+    End Property
+    
+    Public Property sourceDocSubSeq() As AttributeType
+        Get
+            Return Me.sourceDocSubSeqField
+        End Get
+        Set
+            Me.sourceDocSubSeqField = value
+            Me.RaisePropertyChanged("sourceDocSubSeq")
+        End Set
+    End Property
+    
+    Public Property vendPart() As AttributeType
+        Get
+            Return Me.vendPartField
+        End Get
+        Set
+            Me.vendPartField = value
+            Me.RaisePropertyChanged("vendPart")
+        End Set
+    End Property
+    
+    Public Property vendQty() As AttributeType
+        Get
+            Return Me.vendQtyField
+        End Get
+        Set
+            Me.vendQtyField = value
+            Me.RaisePropertyChanged("vendQty")
+        End Set
+    End Property
+    
+    Public Property unitCost() As AttributeType
+        Get
+            Return Me.unitCostField
+        End Get
+        Set
+            Me.unitCostField = value
+            Me.RaisePropertyChanged("unitCost")
+        End Set
+    End Property
+    
+    Public Property poCode() As AttributeType
+        Get
+            Return Me.poCodeField
+        End Get
+        Set
+            Me.poCodeField = value
+            Me.RaisePropertyChanged("poCode")
+        End Set
+    End Property
+    
+    Public Property poItem() As AttributeType
+        Get
+            Return Me.poItemField
+        End Get
+        Set
+            Me.poItemField = value
+            Me.RaisePropertyChanged("poItem")
+        End Set
+    End Property
+    
+    Public Property poSubDetailLine() As AttributeType
+        Get
+            Return Me.poSubDetailLineField
+        End Get
+        Set
+            Me.poSubDetailLineField = value
+            Me.RaisePropertyChanged("poSubDetailLine")
+        End Set
+    End Property
+    
+    Public Property part() As AttributeType
+        Get
+            Return Me.partField
+        End Get
+        Set
+            Me.partField = value
+            Me.RaisePropertyChanged("part")
+        End Set
+    End Property
+    
+    Public Property editDate() As AttributeType
+        Get
+            Return Me.editDateField
+        End Get
+        Set
+            Me.editDateField = value
+            Me.RaisePropertyChanged("editDate")
+        End Set
+    End Property
+    
+    Public Property editClerk() As AttributeType
+        Get
+            Return Me.editClerkField
+        End Get
+        Set
+            Me.editClerkField = value
+            Me.RaisePropertyChanged("editClerk")
+        End Set
+    End Property
+    
+    Public Property longDesc() As AttributeType
+        Get
+            Return Me.longDescField
+        End Get
+        Set
+            Me.longDescField = value
+            Me.RaisePropertyChanged("longDesc")
+        End Set
+    End Property
+    
+    Public Property extRefcode() As AttributeType
+        Get
+            Return Me.extRefcodeField
+        End Get
+        Set
+            Me.extRefcodeField = value
+            Me.RaisePropertyChanged("extRefcode")
+        End Set
+    End Property
+    
+    Public Property adjTranxNo() As AttributeType
+        Get
+            Return Me.adjTranxNoField
+        End Get
+        Set
+            Me.adjTranxNoField = value
+            Me.RaisePropertyChanged("adjTranxNo")
+        End Set
+    End Property
+    
+    Public Property currCode() As AttributeType
+        Get
+            Return Me.currCodeField
+        End Get
+        Set
+            Me.currCodeField = value
+            Me.RaisePropertyChanged("currCode")
+        End Set
+    End Property
+    
+    Public Property description() As AttributeType
+        Get
+            Return Me.descriptionField
+        End Get
+        Set
+            Me.descriptionField = value
+            Me.RaisePropertyChanged("description")
+        End Set
+    End Property
+    
+    Public Property tax1Amt() As AttributeType
+        Get
+            Return Me.tax1AmtField
+        End Get
+        Set
+            Me.tax1AmtField = value
+            Me.RaisePropertyChanged("tax1Amt")
+        End Set
+    End Property
+    
+    Public Property tax2Amt() As AttributeType
+        Get
+            Return Me.tax2AmtField
+        End Get
+        Set
+            Me.tax2AmtField = value
+            Me.RaisePropertyChanged("tax2Amt")
+        End Set
+    End Property
+    
+    Public Property tax1RebateAmt() As AttributeType
+        Get
+            Return Me.tax1RebateAmtField
+        End Get
+        Set
+            Me.tax1RebateAmtField = value
+            Me.RaisePropertyChanged("tax1RebateAmt")
+        End Set
+    End Property
+    
+    Public Property shipAmt() As AttributeType
+        Get
+            Return Me.shipAmtField
+        End Get
+        Set
+            Me.shipAmtField = value
+            Me.RaisePropertyChanged("shipAmt")
+        End Set
+    End Property
+    
+    Public Property markupAmt() As AttributeType
+        Get
+            Return Me.markupAmtField
+        End Get
+        Set
+            Me.markupAmtField = value
+            Me.RaisePropertyChanged("markupAmt")
+        End Set
+    End Property
+    
+    Public Property discountAmt() As AttributeType
+        Get
+            Return Me.discountAmtField
+        End Get
+        Set
+            Me.discountAmtField = value
+            Me.RaisePropertyChanged("discountAmt")
+        End Set
+    End Property
+    
+    Public Property invoiceQty() As AttributeType
+        Get
+            Return Me.invoiceQtyField
+        End Get
+        Set
+            Me.invoiceQtyField = value
+            Me.RaisePropertyChanged("invoiceQty")
+        End Set
+    End Property
+    
+    Public Property invoiceTranxNo() As AttributeType
+        Get
+            Return Me.invoiceTranxNoField
+        End Get
+        Set
+            Me.invoiceTranxNoField = value
+            Me.RaisePropertyChanged("invoiceTranxNo")
+        End Set
+    End Property
+    
+    Public Property invoiceLineSeq() As AttributeType
+        Get
+            Return Me.invoiceLineSeqField
+        End Get
+        Set
+            Me.invoiceLineSeqField = value
+            Me.RaisePropertyChanged("invoiceLineSeq")
+        End Set
+    End Property
+    
+    Public Property invoiceSeq() As AttributeType
+        Get
+            Return Me.invoiceSeqField
+        End Get
+        Set
+            Me.invoiceSeqField = value
+            Me.RaisePropertyChanged("invoiceSeq")
+        End Set
+    End Property
+    
+    Public Property invoiceUnitCost() As AttributeType
+        Get
+            Return Me.invoiceUnitCostField
+        End Get
+        Set
+            Me.invoiceUnitCostField = value
+            Me.RaisePropertyChanged("invoiceUnitCost")
+        End Set
+    End Property
+    
+    Public Property capitalProject() As AttributeType
+        Get
+            Return Me.capitalProjectField
+        End Get
+        Set
+            Me.capitalProjectField = value
+            Me.RaisePropertyChanged("capitalProject")
+        End Set
+    End Property
+    
+    Public Property componentId() As AttributeType
+        Get
+            Return Me.componentIdField
+        End Get
+        Set
+            Me.componentIdField = value
+            Me.RaisePropertyChanged("componentId")
+        End Set
+    End Property
+    
+    Public Property component() As AttributeType
+        Get
+            Return Me.componentField
+        End Get
+        Set
+            Me.componentField = value
+            Me.RaisePropertyChanged("component")
+        End Set
+    End Property
+    
+    Public Property entryDate() As AttributeType
+        Get
+            Return Me.entryDateField
+        End Get
+        Set
+            Me.entryDateField = value
+            Me.RaisePropertyChanged("entryDate")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' This type has no data members and always serializes as an empty details element. Leaving a
+''' line's details property Nothing omits the element instead.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class AeIDisbDTypeDetails
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' IsWrapped False places the insertAeIDisbE element directly in the SOAP body with no
+''' operation wrapper around it. Its element name and namespace are what the service matches on,
+''' so changing either breaks the call.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Public Class insertAeIDisbERequest
+    
+    ''' <summary>
+    ''' This is the single body member, at Order 0. Its namespace must equal the service
+    ''' namespace, or the service does not recognise the body element.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0)>  _
+    Public insertAeIDisbE As insertAeIDisbE
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal insertAeIDisbE As insertAeIDisbE)
+        MyBase.New
+        Me.insertAeIDisbE = insertAeIDisbE
+    End Sub
+End Class
+
+''' <summary>
+''' ClientBase opens the channel on the first call. After a communication failure the channel is
+''' Faulted, and every later call on this instance throws. A faulted instance must be aborted
+''' and replaced, because Close on it throws.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Public Class insertAeIDisbEPortTypeClient
+    Inherits System.ServiceModel.ClientBase(Of OnlineForms.QUADALIN.insertAeIDisbEPortType)
+    Implements OnlineForms.QUADALIN.insertAeIDisbEPortType
+    
+    ''' <summary>
+    ''' Reads the endpoint for insertAeIDisbEPortType from configuration. Throws if
+    ''' configuration has no endpoint for this contract, or more than one.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal endpointConfigurationName As String)
+        MyBase.New(endpointConfigurationName)
+    End Sub
+    
+    ''' <summary>
+    ''' remoteAddress replaces only the address of the named configured endpoint. The binding
+    ''' and behaviors still come from configuration.
+    ''' </summary>
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
+        MyBase.New(endpointConfigurationName, remoteAddress)
+    End Sub
+    
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(endpointConfigurationName, remoteAddress)
+    End Sub
+    
+    ''' <summary>
+    ''' Uses no configuration at all; the caller supplies both the binding and the address.
+    ''' </summary>
+    Public Sub New(ByVal binding As System.ServiceModel.Channels.Binding, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(binding, remoteAddress)
+    End Sub
+    
+    ''' <summary>
+    ''' Interface member that hands the message contract straight to the channel. The plain
+    ''' overloads below reach it by casting Me to the port type.
+    ''' </summary>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Public Function QUADALIN_insertAeIDisbEPortType_insertAeIDisbE(ByVal request As OnlineForms.QUADALIN.insertAeIDisbERequest) As OnlineForms.QUADALIN.updateAePPhsPredResponse Implements OnlineForms.QUADALIN.insertAeIDisbEPortType.insertAeIDisbE
+        Return MyBase.Channel.insertAeIDisbE(request)
+    End Function
+    
+    ''' <summary>
+    ''' Wraps the body in a request contract and returns only success from the reply. A service
+    ''' fault arrives as an exception from the channel call, never as a return value.
+    ''' </summary>
+    Public Function insertAeIDisbE(ByVal insertAeIDisbE1 As OnlineForms.QUADALIN.insertAeIDisbE) As OnlineForms.QUADALIN.success
+        Dim inValue As OnlineForms.QUADALIN.insertAeIDisbERequest = New OnlineForms.QUADALIN.insertAeIDisbERequest()
+        inValue.insertAeIDisbE = insertAeIDisbE1
+        Dim retVal As OnlineForms.QUADALIN.updateAePPhsPredResponse = CType(Me,OnlineForms.QUADALIN.insertAeIDisbEPortType).insertAeIDisbE(inValue)
+        Return retVal.success
+    End Function
+    
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Public Function QUADALIN_insertAeIDisbEPortType_insertAeIDisbEAsync(ByVal request As OnlineForms.QUADALIN.insertAeIDisbERequest) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.updateAePPhsPredResponse) Implements OnlineForms.QUADALIN.insertAeIDisbEPortType.insertAeIDisbEAsync
+        Return MyBase.Channel.insertAeIDisbEAsync(request)
+    End Function
+    
+    ''' <summary>
+    ''' Unlike the synchronous overload, this task yields the whole updateAePPhsPredResponse,
+    ''' not just success. Callers read success from the result themselves.
+    ''' </summary>
+    Public Function insertAeIDisbEAsync(ByVal insertAeIDisbE As OnlineForms.QUADALIN.insertAeIDisbE) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.updateAePPhsPredResponse)
+        Dim inValue As OnlineForms.QUADALIN.insertAeIDisbERequest = New OnlineForms.QUADALIN.insertAeIDisbERequest()
+        inValue.insertAeIDisbE = insertAeIDisbE
+        Return CType(Me,OnlineForms.QUADALIN.insertAeIDisbEPortType).insertAeIDisbEAsync(inValue)
+    End Function
+End Class
+
+''' <summary>
+''' Anonymous type used as the single body element of templateAeMoERequest. Its only serialized
+''' content is the optional facade attribute.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+Public Class templateAeMoE
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private facadeField As FacadeType
+    
+    Private facadeFieldSpecified As Boolean
+    
+    ''' <summary>
+    ''' Presets facade to SPACEMGT so a new instance reads back that value. XmlSerializer also
+    ''' runs this constructor when reading. A message without the facade attribute therefore
+    ''' yields SPACEMGT, with facadeSpecified still False.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+        Me.facadeField = FacadeType.SPACEMGT
+    End Sub
+    
+    ''' <summary>
+    ''' Written as an XML attribute, not a child element, and only while facadeSpecified is
+    ''' True.
+    ''' </summary>
+    <System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property facade() As FacadeType
+        Get
+            Return Me.facadeField
+        End Get
+        Set
+            Me.facadeField = value
+            Me.RaisePropertyChanged("facade")
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' XmlSerializer writes the facade attribute only while this flag is True, and sets it to
+    ''' True when it reads a message that carries facade. It starts False, so the SPACEMGT value
+    ''' from the constructor is not sent until a caller sets this flag. Assigning facade alone
+    ''' leaves the flag unchanged.
+    ''' </summary>
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property facadeSpecified() As Boolean
+        Get
+            Return Me.facadeFieldSpecified
+        End Get
+        Set
+            Me.facadeFieldSpecified = value
+            Me.RaisePropertyChanged("facadeSpecified")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' IsWrapped False puts the templateAeMoE element directly in the SOAP body, with no operation
+''' wrapper around it.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Public Class templateAeMoERequest
+    
+    ''' <summary>
+    ''' This is the single body member, at Order 0. Its namespace must equal the service
+    ''' namespace for the body element to match.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0)>  _
+    Public templateAeMoE As templateAeMoE
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal templateAeMoE As templateAeMoE)
+        MyBase.New
+        Me.templateAeMoE = templateAeMoE
+    End Sub
+End Class
+
+''' <summary>
+''' Same channel lifetime as the disbursement client: a Faulted instance cannot be reused or
+''' closed cleanly, only aborted and replaced.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Public Class templateAeMoEPortTypeClient
+    Inherits System.ServiceModel.ClientBase(Of OnlineForms.QUADALIN.templateAeMoEPortType)
+    Implements OnlineForms.QUADALIN.templateAeMoEPortType
+    
+    ''' <summary>
+    ''' Reads the endpoint for templateAeMoEPortType from configuration. Throws if configuration
+    ''' has no endpoint for this contract, or more than one.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal endpointConfigurationName As String)
+        MyBase.New(endpointConfigurationName)
+    End Sub
+    
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
+        MyBase.New(endpointConfigurationName, remoteAddress)
+    End Sub
+    
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(endpointConfigurationName, remoteAddress)
+    End Sub
+    
+    ''' <summary>
+    ''' Uses no configuration at all; the caller supplies both the binding and the address.
+    ''' </summary>
+    Public Sub New(ByVal binding As System.ServiceModel.Channels.Binding, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(binding, remoteAddress)
+    End Sub
+    
+    ''' <summary>
+    ''' Interface member that passes the message contract straight to the channel. The plain
+    ''' overloads below reach it through a cast of Me to the port type.
+    ''' </summary>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Public Function QUADALIN_templateAeMoEPortType_templateAeMoE(ByVal request As OnlineForms.QUADALIN.templateAeMoERequest) As OnlineForms.QUADALIN.findAeMoEByKeyResponse Implements OnlineForms.QUADALIN.templateAeMoEPortType.templateAeMoE
+        Return MyBase.Channel.templateAeMoE(request)
+    End Function
+    
+    ''' <summary>
+    ''' Wraps the template request and returns only the aeMoE member of the
+    ''' findAeMoEByKeyResponse reply. A service fault arrives as an exception, not as a return
+    ''' value.
+    ''' </summary>
+    Public Function templateAeMoE(ByVal templateAeMoE1 As OnlineForms.QUADALIN.templateAeMoE) As OnlineForms.QUADALIN.AeMoEType
+        Dim inValue As OnlineForms.QUADALIN.templateAeMoERequest = New OnlineForms.QUADALIN.templateAeMoERequest()
+        inValue.templateAeMoE = templateAeMoE1
+        Dim retVal As OnlineForms.QUADALIN.findAeMoEByKeyResponse = CType(Me,OnlineForms.QUADALIN.templateAeMoEPortType).templateAeMoE(inValue)
+        Return retVal.aeMoE
+    End Function
+    
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Public Function QUADALIN_templateAeMoEPortType_templateAeMoEAsync(ByVal request As OnlineForms.QUADALIN.templateAeMoERequest) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.findAeMoEByKeyResponse) Implements OnlineForms.QUADALIN.templateAeMoEPortType.templateAeMoEAsync
+        Return MyBase.Channel.templateAeMoEAsync(request)
+    End Function
+    
+    ''' <summary>
+    ''' Unlike the synchronous overload, this task yields the whole findAeMoEByKeyResponse.
+    ''' Callers take aeMoE from the result themselves.
+    ''' </summary>
+    Public Function templateAeMoEAsync(ByVal templateAeMoE As OnlineForms.QUADALIN.templateAeMoE) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.findAeMoEByKeyResponse)
+        Dim inValue As OnlineForms.QUADALIN.templateAeMoERequest = New OnlineForms.QUADALIN.templateAeMoERequest()
+        inValue.templateAeMoE = templateAeMoE
+        Return CType(Me,OnlineForms.QUADALIN.templateAeMoEPortType).templateAeMoEAsync(inValue)
+    End Function
+End Class

@@ -24,7 +24,7 @@ Public Interface insertAeCApiPrjEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCApiPrjE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCApiPrjE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCApiPrjE(ByVal request As OnlineForms.FServicesPROD.insertAeCApiPrjERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCApiPrjE(ByVal request As insertAeCApiPrjERequest) As updateAePPhsPredResponse
     
     ''' <summary>
     ''' WCF pairs this method with insertAeCApiPrjE as one operation because of the Async suffix
@@ -33,7 +33,7 @@ Public Interface insertAeCApiPrjEPortType
     ''' contract if they are added here. Those attributes therefore govern both calls.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCApiPrjE", ReplyAction:="*")>  _
-    Function insertAeCApiPrjEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCApiPrjERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCApiPrjEAsync(ByVal request As insertAeCApiPrjERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 ''' <summary>
@@ -55,7 +55,7 @@ Public Interface insertAeCConEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCConE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCConE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCConE(ByVal request As OnlineForms.FServicesPROD.insertAeCConERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCConE(ByVal request As insertAeCConERequest) As updateAePPhsPredResponse
     
     ''' <summary>
     ''' ReplyAction "*" means the client does not check the action header of the reply. Any
@@ -63,7 +63,7 @@ Public Interface insertAeCConEPortType
     ''' a body of the wrong shape fails at deserialization rather than at action matching.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCConE", ReplyAction:="*")>  _
-    Function insertAeCConEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCConERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCConEAsync(ByVal request As insertAeCConERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 ''' <summary>
@@ -83,7 +83,7 @@ Public Interface insertAeCInvDPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCInvD", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCInvD", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCInvD(ByVal request As OnlineForms.FServicesPROD.insertAeCInvDRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCInvD(ByVal request As insertAeCInvDRequest) As updateAePPhsPredResponse
     
     ''' <summary>
     ''' The returned task completes when the reply or a fault arrives. A fault from the service
@@ -91,7 +91,7 @@ Public Interface insertAeCInvDPortType
     ''' not only the call.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCInvD", ReplyAction:="*")>  _
-    Function insertAeCInvDAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCInvDRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCInvDAsync(ByVal request As insertAeCInvDRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -106,7 +106,7 @@ Public Interface insertAeCPrjConEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCPrjConE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCPrjConE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCPrjConE(ByVal request As OnlineForms.FServicesPROD.insertAeCPrjConERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCPrjConE(ByVal request As insertAeCPrjConERequest) As updateAePPhsPredResponse
     
     ''' <summary>
     ''' This Action must stay identical to the one on insertAeCPrjConE. WCF refuses a matched
@@ -114,7 +114,7 @@ Public Interface insertAeCPrjConEPortType
     ''' client is built.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCPrjConE", ReplyAction:="*")>  _
-    Function insertAeCPrjConEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCPrjConERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCPrjConEAsync(ByVal request As insertAeCPrjConERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 ''' <summary>
@@ -134,10 +134,10 @@ Public Interface insertAeCpConsultInvPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCpConsultInv", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCpConsultInv", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCpConsultInv(ByVal request As OnlineForms.FServicesPROD.insertAeCpConsultInvRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCpConsultInv(ByVal request As insertAeCpConsultInvRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCpConsultInv", ReplyAction:="*")>  _
-    Function insertAeCpConsultInvAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCpConsultInvRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCpConsultInvAsync(ByVal request As insertAeCpConsultInvRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -147,10 +147,10 @@ Public Interface insertAeCpExtEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCpExtE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCpExtE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCpExtE(ByVal request As OnlineForms.FServicesPROD.insertAeCpExtERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCpExtE(ByVal request As insertAeCpExtERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCpExtE", ReplyAction:="*")>  _
-    Function insertAeCpExtEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCpExtERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCpExtEAsync(ByVal request As insertAeCpExtERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -164,10 +164,10 @@ Public Interface insertAeCpPayAppPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCpPayApp", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCpPayApp", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCpPayApp(ByVal request As OnlineForms.FServicesPROD.insertAeCpPayAppRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCpPayApp(ByVal request As insertAeCpPayAppRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCpPayApp", ReplyAction:="*")>  _
-    Function insertAeCpPayAppAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCpPayAppRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCpPayAppAsync(ByVal request As insertAeCpPayAppRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -177,10 +177,10 @@ Public Interface insertAeCpPrjActivityPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeCpPrjActivity", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeCpPrjActivity", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeCpPrjActivity(ByVal request As OnlineForms.FServicesPROD.insertAeCpPrjActivityRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeCpPrjActivity(ByVal request As insertAeCpPrjActivityRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeCpPrjActivity", ReplyAction:="*")>  _
-    Function insertAeCpPrjActivityAsync(ByVal request As OnlineForms.FServicesPROD.insertAeCpPrjActivityRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeCpPrjActivityAsync(ByVal request As insertAeCpPrjActivityRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -190,10 +190,10 @@ Public Interface insertAeHEmpEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeHEmpE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeHEmpE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeHEmpE(ByVal request As OnlineForms.FServicesPROD.insertAeHEmpERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeHEmpE(ByVal request As insertAeHEmpERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeHEmpE", ReplyAction:="*")>  _
-    Function insertAeHEmpEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeHEmpERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeHEmpEAsync(ByVal request As insertAeHEmpERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -203,14 +203,14 @@ Public Interface insertAeIAqrRPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIAqrR", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIAqrR", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIAqrR(ByVal request As OnlineForms.FServicesPROD.insertAeIAqrRRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIAqrR(ByVal request As insertAeIAqrRRequest) As updateAePPhsPredResponse
     
     ''' <summary>
     ''' The Async method and the synchronous method are alternatives for the same insert, not
     ''' steps. Calling both sends two separate request messages.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIAqrR", ReplyAction:="*")>  _
-    Function insertAeIAqrRAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIAqrRRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIAqrRAsync(ByVal request As insertAeIAqrRRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -220,10 +220,10 @@ Public Interface insertAeIDisbEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIDisbE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIDisbE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIDisbE(ByVal request As OnlineForms.FServicesPROD.insertAeIDisbERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIDisbE(ByVal request As insertAeIDisbERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIDisbE", ReplyAction:="*")>  _
-    Function insertAeIDisbEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIDisbERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIDisbEAsync(ByVal request As insertAeIDisbERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -233,10 +233,10 @@ Public Interface insertAeIExtEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIExtE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIExtE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIExtE(ByVal request As OnlineForms.FServicesPROD.insertAeIExtERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIExtE(ByVal request As insertAeIExtERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIExtE", ReplyAction:="*")>  _
-    Function insertAeIExtEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIExtERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIExtEAsync(ByVal request As insertAeIExtERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -251,10 +251,10 @@ Public Interface insertAeIPoeENotesPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIPoeENotes", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIPoeENotes", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIPoeENotes(ByVal request As OnlineForms.FServicesPROD.insertAeIPoeENotesRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIPoeENotes(ByVal request As insertAeIPoeENotesRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIPoeENotes", ReplyAction:="*")>  _
-    Function insertAeIPoeENotesAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIPoeENotesRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIPoeENotesAsync(ByVal request As insertAeIPoeENotesRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -264,10 +264,10 @@ Public Interface insertAeIPoeEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIPoeE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIPoeE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIPoeE(ByVal request As OnlineForms.FServicesPROD.insertAeIPoeERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIPoeE(ByVal request As insertAeIPoeERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIPoeE", ReplyAction:="*")>  _
-    Function insertAeIPoeEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIPoeERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIPoeEAsync(ByVal request As insertAeIPoeERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -277,10 +277,10 @@ Public Interface insertAeIRecEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIRecE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIRecE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIRecE(ByVal request As OnlineForms.FServicesPROD.insertAeIRecERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIRecE(ByVal request As insertAeIRecERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIRecE", ReplyAction:="*")>  _
-    Function insertAeIRecEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIRecERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIRecEAsync(ByVal request As insertAeIRecERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -290,10 +290,10 @@ Public Interface insertAeIReleaseEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIReleaseE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIReleaseE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIReleaseE(ByVal request As OnlineForms.FServicesPROD.insertAeIReleaseERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIReleaseE(ByVal request As insertAeIReleaseERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIReleaseE", ReplyAction:="*")>  _
-    Function insertAeIReleaseEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIReleaseERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIReleaseEAsync(ByVal request As insertAeIReleaseERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -303,10 +303,10 @@ Public Interface insertAeIUomDPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeIUomD", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeIUomD", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeIUomD(ByVal request As OnlineForms.FServicesPROD.insertAeIUomDRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeIUomD(ByVal request As insertAeIUomDRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeIUomD", ReplyAction:="*")>  _
-    Function insertAeIUomDAsync(ByVal request As OnlineForms.FServicesPROD.insertAeIUomDRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeIUomDAsync(ByVal request As insertAeIUomDRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -316,10 +316,10 @@ Public Interface insertAeJPrjEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeJPrjE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeJPrjE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeJPrjE(ByVal request As OnlineForms.FServicesPROD.insertAeJPrjERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeJPrjE(ByVal request As insertAeJPrjERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeJPrjE", ReplyAction:="*")>  _
-    Function insertAeJPrjEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeJPrjERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeJPrjEAsync(ByVal request As insertAeJPrjERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -334,10 +334,10 @@ Public Interface insertAeKacRequestEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeKacRequestE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeKacRequestE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeKacRequestE(ByVal request As OnlineForms.FServicesPROD.insertAeKacRequestERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeKacRequestE(ByVal request As insertAeKacRequestERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeKacRequestE", ReplyAction:="*")>  _
-    Function insertAeKacRequestEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeKacRequestERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeKacRequestEAsync(ByVal request As insertAeKacRequestERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -347,10 +347,10 @@ Public Interface insertAeLShpEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeLShpE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeLShpE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeLShpE(ByVal request As OnlineForms.FServicesPROD.insertAeLShpERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeLShpE(ByVal request As insertAeLShpERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeLShpE", ReplyAction:="*")>  _
-    Function insertAeLShpEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeLShpERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeLShpEAsync(ByVal request As insertAeLShpERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -360,10 +360,10 @@ Public Interface insertAeMoEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeMoE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeMoE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeMoE(ByVal request As OnlineForms.FServicesPROD.insertAeMoERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeMoE(ByVal request As insertAeMoERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeMoE", ReplyAction:="*")>  _
-    Function insertAeMoEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeMoERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeMoEAsync(ByVal request As insertAeMoERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 ''' <summary>
@@ -378,10 +378,10 @@ Public Interface insertAePPhsPredPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePPhsPred", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePPhsPred", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePPhsPred(ByVal request As OnlineForms.FServicesPROD.insertAePPhsPredRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePPhsPred(ByVal request As insertAePPhsPredRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePPhsPred", ReplyAction:="*")>  _
-    Function insertAePPhsPredAsync(ByVal request As OnlineForms.FServicesPROD.insertAePPhsPredRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePPhsPredAsync(ByVal request As insertAePPhsPredRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -391,10 +391,10 @@ Public Interface insertAePProEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePProE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePProE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePProE(ByVal request As OnlineForms.FServicesPROD.insertAePProERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePProE(ByVal request As insertAePProERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePProE", ReplyAction:="*")>  _
-    Function insertAePProEAsync(ByVal request As OnlineForms.FServicesPROD.insertAePProERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePProEAsync(ByVal request As insertAePProERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -404,10 +404,10 @@ Public Interface insertAePReqENotesPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePReqENotes", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePReqENotes", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePReqENotes(ByVal request As OnlineForms.FServicesPROD.insertAePReqENotesRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePReqENotes(ByVal request As insertAePReqENotesRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePReqENotes", ReplyAction:="*")>  _
-    Function insertAePReqENotesAsync(ByVal request As OnlineForms.FServicesPROD.insertAePReqENotesRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePReqENotesAsync(ByVal request As insertAePReqENotesRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -417,10 +417,10 @@ Public Interface insertAePReqEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePReqE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePReqE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePReqE(ByVal request As OnlineForms.FServicesPROD.insertAePReqERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePReqE(ByVal request As insertAePReqERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePReqE", ReplyAction:="*")>  _
-    Function insertAePReqEAsync(ByVal request As OnlineForms.FServicesPROD.insertAePReqERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePReqEAsync(ByVal request As insertAePReqERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -430,10 +430,10 @@ Public Interface insertAePWkaEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePWkaE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePWkaE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePWkaE(ByVal request As OnlineForms.FServicesPROD.insertAePWkaERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePWkaE(ByVal request As insertAePWkaERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePWkaE", ReplyAction:="*")>  _
-    Function insertAePWkaEAsync(ByVal request As OnlineForms.FServicesPROD.insertAePWkaERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePWkaEAsync(ByVal request As insertAePWkaERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -443,10 +443,10 @@ Public Interface insertAePlanProEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAePlanProE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAePlanProE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAePlanProE(ByVal request As OnlineForms.FServicesPROD.insertAePlanProERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAePlanProE(ByVal request As insertAePlanProERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAePlanProE", ReplyAction:="*")>  _
-    Function insertAePlanProEAsync(ByVal request As OnlineForms.FServicesPROD.insertAePlanProERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAePlanProEAsync(ByVal request As insertAePlanProERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -456,10 +456,10 @@ Public Interface insertAeSAdjEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeSAdjE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeSAdjE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeSAdjE(ByVal request As OnlineForms.FServicesPROD.insertAeSAdjERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeSAdjE(ByVal request As insertAeSAdjERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeSAdjE", ReplyAction:="*")>  _
-    Function insertAeSAdjEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeSAdjERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeSAdjEAsync(ByVal request As insertAeSAdjERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -469,10 +469,10 @@ Public Interface insertAeSBldCUdfPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeSBldCUdf", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeSBldCUdf", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeSBldCUdf(ByVal request As OnlineForms.FServicesPROD.insertAeSBldCUdfRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeSBldCUdf(ByVal request As insertAeSBldCUdfRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeSBldCUdf", ReplyAction:="*")>  _
-    Function insertAeSBldCUdfAsync(ByVal request As OnlineForms.FServicesPROD.insertAeSBldCUdfRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeSBldCUdfAsync(ByVal request As insertAeSBldCUdfRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -482,10 +482,10 @@ Public Interface insertAeSCtrEPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeSCtrE", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeSCtrE", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeSCtrE(ByVal request As OnlineForms.FServicesPROD.insertAeSCtrERequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeSCtrE(ByVal request As insertAeSCtrERequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeSCtrE", ReplyAction:="*")>  _
-    Function insertAeSCtrEAsync(ByVal request As OnlineForms.FServicesPROD.insertAeSCtrERequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeSCtrEAsync(ByVal request As insertAeSCtrERequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -495,8 +495,8 @@ Public Interface insertAeSFndApiPortType
     <System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="insertAeSFndApi", Name:="exception", [Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
      System.ServiceModel.OperationContractAttribute(Action:="insertAeSFndApi", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-    Function insertAeSFndApi(ByVal request As OnlineForms.FServicesPROD.insertAeSFndApiRequest) As OnlineForms.FServicesPROD.updateAePPhsPredResponse
+    Function insertAeSFndApi(ByVal request As insertAeSFndApiRequest) As updateAePPhsPredResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="insertAeSFndApi", ReplyAction:="*")>  _
-    Function insertAeSFndApiAsync(ByVal request As OnlineForms.FServicesPROD.insertAeSFndApiRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.updateAePPhsPredResponse)
+    Function insertAeSFndApiAsync(ByVal request As insertAeSFndApiRequest) As System.Threading.Tasks.Task(Of updateAePPhsPredResponse)
 End Interface

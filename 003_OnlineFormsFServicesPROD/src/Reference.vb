@@ -26,7 +26,7 @@ Public Interface findAeAAssetEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAAssetEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeAAssetEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeAAssetEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeAAssetEByDocumentRequest) As OnlineForms.FServicesPROD.findAeAAssetEByDocumentResponse
+    Function findAeAAssetEByDocument(ByVal request As findAeAAssetEByDocumentRequest) As findAeAAssetEByDocumentResponse
     
     ''' <summary>
     ''' WCF pairs this Task-returning method with the synchronous method of the same name
@@ -36,7 +36,7 @@ Public Interface findAeAAssetEByDocumentPortType
     ''' editing.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAAssetEByDocument", ReplyAction:="*")>  _
-    Function findAeAAssetEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeAAssetEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeAAssetEByDocumentResponse)
+    Function findAeAAssetEByDocumentAsync(ByVal request As findAeAAssetEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeAAssetEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -54,14 +54,14 @@ Public Interface findAeAAssetEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAAssetEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeAAssetEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeAAssetEByKey(ByVal request As OnlineForms.FServicesPROD.findAeAAssetEByKeyRequest) As OnlineForms.FServicesPROD.templateAeAAssetEResponse
+    Function findAeAAssetEByKey(ByVal request As findAeAAssetEByKeyRequest) As templateAeAAssetEResponse
     
     ''' <summary>
     ''' Returns the same template response type as the synchronous method; both must change
     ''' together.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAAssetEByKey", ReplyAction:="*")>  _
-    Function findAeAAssetEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeAAssetEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.templateAeAAssetEResponse)
+    Function findAeAAssetEByKeyAsync(ByVal request As findAeAAssetEByKeyRequest) As System.Threading.Tasks.Task(Of templateAeAAssetEResponse)
 End Interface
 
 ''' <summary>
@@ -78,10 +78,10 @@ Public Interface findAeAstLeaseInvByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAstLeaseInvByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeAstLeaseInvByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeAstLeaseInvByDocument(ByVal request As OnlineForms.FServicesPROD.findAeAstLeaseInvByDocumentRequest) As OnlineForms.FServicesPROD.findAeAstLeaseInvByDocumentResponse
+    Function findAeAstLeaseInvByDocument(ByVal request As findAeAstLeaseInvByDocumentRequest) As findAeAstLeaseInvByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAstLeaseInvByDocument", ReplyAction:="*")>  _
-    Function findAeAstLeaseInvByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeAstLeaseInvByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeAstLeaseInvByDocumentResponse)
+    Function findAeAstLeaseInvByDocumentAsync(ByVal request As findAeAstLeaseInvByDocumentRequest) As System.Threading.Tasks.Task(Of findAeAstLeaseInvByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -95,10 +95,10 @@ Public Interface findAeAstLeaseInvByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAstLeaseInvByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeAstLeaseInvByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeAstLeaseInvByKey(ByVal request As OnlineForms.FServicesPROD.findAeAstLeaseInvByKeyRequest) As OnlineForms.FServicesPROD.findAeAstLeaseInvByKeyResponse
+    Function findAeAstLeaseInvByKey(ByVal request As findAeAstLeaseInvByKeyRequest) As findAeAstLeaseInvByKeyResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeAstLeaseInvByKey", ReplyAction:="*")>  _
-    Function findAeAstLeaseInvByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeAstLeaseInvByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeAstLeaseInvByKeyResponse)
+    Function findAeAstLeaseInvByKeyAsync(ByVal request As findAeAstLeaseInvByKeyRequest) As System.Threading.Tasks.Task(Of findAeAstLeaseInvByKeyResponse)
 End Interface
 
 ''' <summary>
@@ -112,10 +112,10 @@ Public Interface findAeBFacEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBFacEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeBFacEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeBFacEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeBFacEByDocumentRequest) As OnlineForms.FServicesPROD.findAeBFacEByDocumentResponse
+    Function findAeBFacEByDocument(ByVal request As findAeBFacEByDocumentRequest) As findAeBFacEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBFacEByDocument", ReplyAction:="*")>  _
-    Function findAeBFacEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeBFacEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeBFacEByDocumentResponse)
+    Function findAeBFacEByDocumentAsync(ByVal request As findAeBFacEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeBFacEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -128,10 +128,10 @@ Public Interface findAeBLocDByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBLocDByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeBLocDByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeBLocDByDocument(ByVal request As OnlineForms.FServicesPROD.findAeBLocDByDocumentRequest) As OnlineForms.FServicesPROD.findAeBLocDByDocumentResponse
+    Function findAeBLocDByDocument(ByVal request As findAeBLocDByDocumentRequest) As findAeBLocDByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBLocDByDocument", ReplyAction:="*")>  _
-    Function findAeBLocDByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeBLocDByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeBLocDByDocumentResponse)
+    Function findAeBLocDByDocumentAsync(ByVal request As findAeBLocDByDocumentRequest) As System.Threading.Tasks.Task(Of findAeBLocDByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -150,10 +150,10 @@ Public Interface findAeBRegEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBRegEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeBRegEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeBRegEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeBRegEByDocumentRequest) As OnlineForms.FServicesPROD.findRegionDocumentByDocumentResponse
+    Function findAeBRegEByDocument(ByVal request As findAeBRegEByDocumentRequest) As findRegionDocumentByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBRegEByDocument", ReplyAction:="*")>  _
-    Function findAeBRegEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeBRegEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findRegionDocumentByDocumentResponse)
+    Function findAeBRegEByDocumentAsync(ByVal request As findAeBRegEByDocumentRequest) As System.Threading.Tasks.Task(Of findRegionDocumentByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -167,10 +167,10 @@ Public Interface findAeBZoneCodeByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBZoneCodeByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeBZoneCodeByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeBZoneCodeByDocument(ByVal request As OnlineForms.FServicesPROD.findAeBZoneCodeByDocumentRequest) As OnlineForms.FServicesPROD.findAeBZoneCodeByDocumentResponse
+    Function findAeBZoneCodeByDocument(ByVal request As findAeBZoneCodeByDocumentRequest) As findAeBZoneCodeByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeBZoneCodeByDocument", ReplyAction:="*")>  _
-    Function findAeBZoneCodeByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeBZoneCodeByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeBZoneCodeByDocumentResponse)
+    Function findAeBZoneCodeByDocumentAsync(ByVal request As findAeBZoneCodeByDocumentRequest) As System.Threading.Tasks.Task(Of findAeBZoneCodeByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -184,10 +184,10 @@ Public Interface findAeCApiConDByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConDByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCApiConDByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCApiConDByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCApiConDByDocumentRequest) As OnlineForms.FServicesPROD.findAeCApiConDByDocumentResponse
+    Function findAeCApiConDByDocument(ByVal request As findAeCApiConDByDocumentRequest) As findAeCApiConDByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConDByDocument", ReplyAction:="*")>  _
-    Function findAeCApiConDByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCApiConDByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCApiConDByDocumentResponse)
+    Function findAeCApiConDByDocumentAsync(ByVal request As findAeCApiConDByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCApiConDByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -201,10 +201,10 @@ Public Interface findAeCApiConEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCApiConEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCApiConEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCApiConEByDocumentRequest) As OnlineForms.FServicesPROD.findAeCApiConEByDocumentResponse
+    Function findAeCApiConEByDocument(ByVal request As findAeCApiConEByDocumentRequest) As findAeCApiConEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConEByDocument", ReplyAction:="*")>  _
-    Function findAeCApiConEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCApiConEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCApiConEByDocumentResponse)
+    Function findAeCApiConEByDocumentAsync(ByVal request As findAeCApiConEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCApiConEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -217,10 +217,10 @@ Public Interface findAeCApiConEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCApiConEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCApiConEByKey(ByVal request As OnlineForms.FServicesPROD.findAeCApiConEByKeyRequest) As OnlineForms.FServicesPROD.findAeCApiConEByKeyResponse
+    Function findAeCApiConEByKey(ByVal request As findAeCApiConEByKeyRequest) As findAeCApiConEByKeyResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiConEByKey", ReplyAction:="*")>  _
-    Function findAeCApiConEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeCApiConEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCApiConEByKeyResponse)
+    Function findAeCApiConEByKeyAsync(ByVal request As findAeCApiConEByKeyRequest) As System.Threading.Tasks.Task(Of findAeCApiConEByKeyResponse)
 End Interface
 
 ''' <summary>
@@ -237,10 +237,10 @@ Public Interface findAeCApiPrjEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiPrjEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCApiPrjEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCApiPrjEByKey(ByVal request As OnlineForms.FServicesPROD.findAeCApiPrjEByKeyRequest) As OnlineForms.FServicesPROD.templateAeCApiPrjEResponse
+    Function findAeCApiPrjEByKey(ByVal request As findAeCApiPrjEByKeyRequest) As templateAeCApiPrjEResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCApiPrjEByKey", ReplyAction:="*")>  _
-    Function findAeCApiPrjEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeCApiPrjEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.templateAeCApiPrjEResponse)
+    Function findAeCApiPrjEByKeyAsync(ByVal request As findAeCApiPrjEByKeyRequest) As System.Threading.Tasks.Task(Of templateAeCApiPrjEResponse)
 End Interface
 
 ''' <summary>
@@ -253,10 +253,10 @@ Public Interface findAeCConEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCConEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCConEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCConEByDocumentRequest) As OnlineForms.FServicesPROD.findAeCConEByDocumentResponse
+    Function findAeCConEByDocument(ByVal request As findAeCConEByDocumentRequest) As findAeCConEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConEByDocument", ReplyAction:="*")>  _
-    Function findAeCConEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCConEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCConEByDocumentResponse)
+    Function findAeCConEByDocumentAsync(ByVal request As findAeCConEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCConEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -269,10 +269,10 @@ Public Interface findAeCConEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCConEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCConEByKey(ByVal request As OnlineForms.FServicesPROD.findAeCConEByKeyRequest) As OnlineForms.FServicesPROD.findAeCConEByKeyResponse
+    Function findAeCConEByKey(ByVal request As findAeCConEByKeyRequest) As findAeCConEByKeyResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConEByKey", ReplyAction:="*")>  _
-    Function findAeCConEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeCConEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCConEByKeyResponse)
+    Function findAeCConEByKeyAsync(ByVal request As findAeCConEByKeyRequest) As System.Threading.Tasks.Task(Of findAeCConEByKeyResponse)
 End Interface
 
 ''' <summary>
@@ -285,10 +285,10 @@ Public Interface findAeCConInvoiceCByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConInvoiceCByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCConInvoiceCByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCConInvoiceCByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCConInvoiceCByDocumentRequest) As OnlineForms.FServicesPROD.findAeCConInvoiceCByDocumentResponse
+    Function findAeCConInvoiceCByDocument(ByVal request As findAeCConInvoiceCByDocumentRequest) As findAeCConInvoiceCByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCConInvoiceCByDocument", ReplyAction:="*")>  _
-    Function findAeCConInvoiceCByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCConInvoiceCByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCConInvoiceCByDocumentResponse)
+    Function findAeCConInvoiceCByDocumentAsync(ByVal request As findAeCConInvoiceCByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCConInvoiceCByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -301,10 +301,10 @@ Public Interface findAeCInvDByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCInvDByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCInvDByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCInvDByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCInvDByDocumentRequest) As OnlineForms.FServicesPROD.findAeCInvDByDocumentResponse
+    Function findAeCInvDByDocument(ByVal request As findAeCInvDByDocumentRequest) As findAeCInvDByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCInvDByDocument", ReplyAction:="*")>  _
-    Function findAeCInvDByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCInvDByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCInvDByDocumentResponse)
+    Function findAeCInvDByDocumentAsync(ByVal request As findAeCInvDByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCInvDByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -318,10 +318,10 @@ Public Interface findAeCpCompStatusEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpCompStatusEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCpCompStatusEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCpCompStatusEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCpCompStatusEByDocumentRequest) As OnlineForms.FServicesPROD.findAeCpCompStatusEByDocumentResponse
+    Function findAeCpCompStatusEByDocument(ByVal request As findAeCpCompStatusEByDocumentRequest) As findAeCpCompStatusEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpCompStatusEByDocument", ReplyAction:="*")>  _
-    Function findAeCpCompStatusEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCpCompStatusEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCpCompStatusEByDocumentResponse)
+    Function findAeCpCompStatusEByDocumentAsync(ByVal request As findAeCpCompStatusEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCpCompStatusEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -335,10 +335,10 @@ Public Interface findAeCpPrjActivityByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjActivityByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCpPrjActivityByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCpPrjActivityByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjActivityByDocumentRequest) As OnlineForms.FServicesPROD.findAeCpPrjActivityByDocumentResponse
+    Function findAeCpPrjActivityByDocument(ByVal request As findAeCpPrjActivityByDocumentRequest) As findAeCpPrjActivityByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjActivityByDocument", ReplyAction:="*")>  _
-    Function findAeCpPrjActivityByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjActivityByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCpPrjActivityByDocumentResponse)
+    Function findAeCpPrjActivityByDocumentAsync(ByVal request As findAeCpPrjActivityByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCpPrjActivityByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -352,10 +352,10 @@ Public Interface findAeCpPrjCompAcctByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompAcctByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCpPrjCompAcctByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCpPrjCompAcctByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompAcctByDocumentRequest) As OnlineForms.FServicesPROD.findAeCpPrjCompAcctByDocumentResponse
+    Function findAeCpPrjCompAcctByDocument(ByVal request As findAeCpPrjCompAcctByDocumentRequest) As findAeCpPrjCompAcctByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompAcctByDocument", ReplyAction:="*")>  _
-    Function findAeCpPrjCompAcctByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompAcctByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCpPrjCompAcctByDocumentResponse)
+    Function findAeCpPrjCompAcctByDocumentAsync(ByVal request As findAeCpPrjCompAcctByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCpPrjCompAcctByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -369,10 +369,10 @@ Public Interface findAeCpPrjCompByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCpPrjCompByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCpPrjCompByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompByDocumentRequest) As OnlineForms.FServicesPROD.findAeCpPrjCompByDocumentResponse
+    Function findAeCpPrjCompByDocument(ByVal request As findAeCpPrjCompByDocumentRequest) As findAeCpPrjCompByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompByDocument", ReplyAction:="*")>  _
-    Function findAeCpPrjCompByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCpPrjCompByDocumentResponse)
+    Function findAeCpPrjCompByDocumentAsync(ByVal request As findAeCpPrjCompByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCpPrjCompByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -385,10 +385,10 @@ Public Interface findAeCpPrjCompFundByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompFundByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeCpPrjCompFundByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeCpPrjCompFundByDocument(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompFundByDocumentRequest) As OnlineForms.FServicesPROD.findAeCpPrjCompFundByDocumentResponse
+    Function findAeCpPrjCompFundByDocument(ByVal request As findAeCpPrjCompFundByDocumentRequest) As findAeCpPrjCompFundByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeCpPrjCompFundByDocument", ReplyAction:="*")>  _
-    Function findAeCpPrjCompFundByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeCpPrjCompFundByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeCpPrjCompFundByDocumentResponse)
+    Function findAeCpPrjCompFundByDocumentAsync(ByVal request As findAeCpPrjCompFundByDocumentRequest) As System.Threading.Tasks.Task(Of findAeCpPrjCompFundByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -401,10 +401,10 @@ Public Interface findAeHEmpEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeHEmpEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeHEmpEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeHEmpEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeHEmpEByDocumentRequest) As OnlineForms.FServicesPROD.findAeHEmpEByDocumentResponse
+    Function findAeHEmpEByDocument(ByVal request As findAeHEmpEByDocumentRequest) As findAeHEmpEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeHEmpEByDocument", ReplyAction:="*")>  _
-    Function findAeHEmpEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeHEmpEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeHEmpEByDocumentResponse)
+    Function findAeHEmpEByDocumentAsync(ByVal request As findAeHEmpEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeHEmpEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -417,10 +417,10 @@ Public Interface findAeHEmpEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeHEmpEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeHEmpEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeHEmpEByKey(ByVal request As OnlineForms.FServicesPROD.findAeHEmpEByKeyRequest) As OnlineForms.FServicesPROD.findAeHEmpEByKeyResponse
+    Function findAeHEmpEByKey(ByVal request As findAeHEmpEByKeyRequest) As findAeHEmpEByKeyResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeHEmpEByKey", ReplyAction:="*")>  _
-    Function findAeHEmpEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeHEmpEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeHEmpEByKeyResponse)
+    Function findAeHEmpEByKeyAsync(ByVal request As findAeHEmpEByKeyRequest) As System.Threading.Tasks.Task(Of findAeHEmpEByKeyResponse)
 End Interface
 
 ''' <summary>
@@ -433,10 +433,10 @@ Public Interface findAeIAqrRByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIAqrRByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeIAqrRByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeIAqrRByDocument(ByVal request As OnlineForms.FServicesPROD.findAeIAqrRByDocumentRequest) As OnlineForms.FServicesPROD.findAeIAqrRByDocumentResponse
+    Function findAeIAqrRByDocument(ByVal request As findAeIAqrRByDocumentRequest) As findAeIAqrRByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIAqrRByDocument", ReplyAction:="*")>  _
-    Function findAeIAqrRByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeIAqrRByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeIAqrRByDocumentResponse)
+    Function findAeIAqrRByDocumentAsync(ByVal request As findAeIAqrRByDocumentRequest) As System.Threading.Tasks.Task(Of findAeIAqrRByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -449,10 +449,10 @@ Public Interface findAeIAqrRByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIAqrRByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeIAqrRByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeIAqrRByKey(ByVal request As OnlineForms.FServicesPROD.findAeIAqrRByKeyRequest) As OnlineForms.FServicesPROD.findAeIAqrRByKeyResponse
+    Function findAeIAqrRByKey(ByVal request As findAeIAqrRByKeyRequest) As findAeIAqrRByKeyResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIAqrRByKey", ReplyAction:="*")>  _
-    Function findAeIAqrRByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeIAqrRByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeIAqrRByKeyResponse)
+    Function findAeIAqrRByKeyAsync(ByVal request As findAeIAqrRByKeyRequest) As System.Threading.Tasks.Task(Of findAeIAqrRByKeyResponse)
 End Interface
 
 ''' <summary>
@@ -469,10 +469,10 @@ Public Interface findAeIDisbEByKeyPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIDisbEByKey", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeIDisbEByKey", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeIDisbEByKey(ByVal request As OnlineForms.FServicesPROD.findAeIDisbEByKeyRequest) As OnlineForms.FServicesPROD.templateAeIDisbEResponse
+    Function findAeIDisbEByKey(ByVal request As findAeIDisbEByKeyRequest) As templateAeIDisbEResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIDisbEByKey", ReplyAction:="*")>  _
-    Function findAeIDisbEByKeyAsync(ByVal request As OnlineForms.FServicesPROD.findAeIDisbEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.templateAeIDisbEResponse)
+    Function findAeIDisbEByKeyAsync(ByVal request As findAeIDisbEByKeyRequest) As System.Threading.Tasks.Task(Of templateAeIDisbEResponse)
 End Interface
 
 ''' <summary>
@@ -485,10 +485,10 @@ Public Interface findAeIExtEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIExtEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeIExtEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeIExtEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeIExtEByDocumentRequest) As OnlineForms.FServicesPROD.findAeIExtEByDocumentResponse
+    Function findAeIExtEByDocument(ByVal request As findAeIExtEByDocumentRequest) As findAeIExtEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeIExtEByDocument", ReplyAction:="*")>  _
-    Function findAeIExtEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeIExtEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeIExtEByDocumentResponse)
+    Function findAeIExtEByDocumentAsync(ByVal request As findAeIExtEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeIExtEByDocumentResponse)
 End Interface
 
 ''' <summary>
@@ -502,8 +502,8 @@ Public Interface findAeILocEByDocumentPortType
     <System.ServiceModel.OperationContractAttribute(Action:="findAeILocEByDocument", ReplyAction:="*"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
      System.ServiceModel.FaultContractAttribute(GetType(exception), Action:="findAeILocEByDocument", Name:="exception", Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
-    Function findAeILocEByDocument(ByVal request As OnlineForms.FServicesPROD.findAeILocEByDocumentRequest) As OnlineForms.FServicesPROD.findAeILocEByDocumentResponse
+    Function findAeILocEByDocument(ByVal request As findAeILocEByDocumentRequest) As findAeILocEByDocumentResponse
     
     <System.ServiceModel.OperationContractAttribute(Action:="findAeILocEByDocument", ReplyAction:="*")>  _
-    Function findAeILocEByDocumentAsync(ByVal request As OnlineForms.FServicesPROD.findAeILocEByDocumentRequest) As System.Threading.Tasks.Task(Of OnlineForms.FServicesPROD.findAeILocEByDocumentResponse)
+    Function findAeILocEByDocumentAsync(ByVal request As findAeILocEByDocumentRequest) As System.Threading.Tasks.Task(Of findAeILocEByDocumentResponse)
 End Interface

@@ -5,17 +5,9 @@ Public Class T2FlexVehiclesTests
 
     Private Const TwoVehicles As String = "<vehicles><vehicle plate=""ABC123"" /><vehicle plate=""XYZ789"" /></vehicles>"
 
-    Private Shared Function FreeAddress() As String
-        Dim probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, System.Net.IPEndPoint).Port
-        probe.Stop()
-        Return "http://127.0.0.1:" & port & "/t2/"
-    End Function
-
     <Fact>
     Public Async Function EachOperationAnswersWhatWasSent() As Task
-        Dim address As String = FreeAddress()
+        Dim address As String = FmaxCalls.FreeAddress()
         Using service As New T2FlexStandIn(address)
             service.Start()
             Dim client As New T2_Flex_VehiclesSoapClient(New BasicHttpBinding(), New EndpointAddress(address))
@@ -29,7 +21,7 @@ Public Class T2FlexVehiclesTests
 
     <Fact>
     Public Sub XmldataThatIsNotXmlReachesTheCallerAsFault()
-        Dim address As String = FreeAddress()
+        Dim address As String = FmaxCalls.FreeAddress()
         Using service As New T2FlexStandIn(address)
             service.Start()
             Dim client As New T2_Flex_VehiclesSoapClient(New BasicHttpBinding(), New EndpointAddress(address))
